@@ -1,0 +1,4 @@
+Partial Public Class frmKnotenEingabe
+    Inherits System.Windows.Forms.Form
+
+End Class
