@@ -665,6 +665,7 @@ Public Class frmHaupt
             Me.MainUltraToolbarsManager.Tools("mnuDateiKreuzOeffnen").SharedProps.Visible = True
             Me.MainUltraToolbarsManager.Tools("mnuDateiKreisOeffnen").SharedProps.Visible = True
             Me.MainUltraToolbarsManager.Tools("mnuDateiKreuzungAlsKreisOeffnen").SharedProps.Visible = True
+            Me.MainUltraToolbarsManager.Tools("mnuDateiKreisAlsKreuzungOeffnen").SharedProps.Visible = True
             Me.MainUltraToolbarsManager.Tools("mnuDateiSchlieszen").SharedProps.Visible = True
             Me.MainUltraToolbarsManager.Tools("mnuDateiBeenden").SharedProps.Visible = True
         Else
@@ -674,6 +675,7 @@ Public Class frmHaupt
             Me.MainUltraToolbarsManager.Tools("mnuDateiKreuzOeffnen").SharedProps.Visible = False
             Me.MainUltraToolbarsManager.Tools("mnuDateiKreisOeffnen").SharedProps.Visible = False
             Me.MainUltraToolbarsManager.Tools("mnuDateiKreuzungAlsKreisOeffnen").SharedProps.Visible = False
+            Me.MainUltraToolbarsManager.Tools("mnuDateiKreisAlsKreuzungOeffnen").SharedProps.Visible = False
             Me.MainUltraToolbarsManager.Tools("mnuDateiSchlieszen").SharedProps.Visible = False
             Me.MainUltraToolbarsManager.Tools("mnuDateiBeenden").SharedProps.Visible = True
         End If

@@ -337,10 +337,10 @@ Partial Public Class frmKnotenEingabe
                 lstitmg.SubItems.Add(FindBezeichnung(lstitm.Text, dtBezeichnung))
                 lstitmg.SubItems.Add(lstitm.SubItems(2))
                 lstitmg.SubItems.Add(lstitm.SubItems(6))
-                ' Sub-items 2, 6, 7 and 10 are copied from the single-flow list by position. When
-                ' index 10 holds "-", "-" is written in place of index 7.
+                ' Sub-items 2, 6, 9 (the waiting time W) and 10 are copied from the single-flow list
+                ' by position. When index 10 holds "-", "-" is written in place of index 9.
                 If lstitm.SubItems(10).Text <> "-" Then
-                    lstitmg.SubItems.Add(lstitm.SubItems(7))
+                    lstitmg.SubItems.Add(lstitm.SubItems(9))
                 Else
                     lstitmg.SubItems.Add("-")
                 End If

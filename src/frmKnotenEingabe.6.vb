@@ -32,9 +32,11 @@ Partial Public Class frmKnotenEingabe
 		If (nAnzahlArme > 4) Then
 			MessageBox.Show("Der Kreisverkehr hat " & nAnzahlArme & " Arme und kann daher nicht in eine Kreuzung umgewandelt werden.", "Umwandlung nicht möglich!", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 			Me.Close()
+			Exit Sub
 		ElseIf (nAnzahlArme < 3) Then
 			MessageBox.Show("Der Anzahl der Kreisverkehrsarme konnte nicht ausgelesen werden.", "Umwandlung nicht möglich!", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 			Me.Close()
+			Exit Sub
 		End If
 
 		' With no Knoten row nothing is written, not even the crossing type.

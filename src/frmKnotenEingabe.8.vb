@@ -122,9 +122,11 @@ Partial Public Class frmKnotenEingabe
 
                     If Not modDatenlesen.DSDatenlesen(strDatei, dsKnoten) Then
                         Me.Close()
+                        GoTo LadenBeendet
                     End If
 
                     DatenlesenImport()
+                    If IsDisposed Then GoTo LadenBeendet
 
                     Datenlesen()
 
@@ -172,6 +174,7 @@ Partial Public Class frmKnotenEingabe
                 ' counts as unchanged until the user edits something.
                 If Not modDatenlesen.DSDatenlesen(strDatei, dsKnoten) Then
                     Me.Close()
+                    GoTo LadenBeendet
                 End If
                 Datenlesen()
 
@@ -197,6 +200,7 @@ Partial Public Class frmKnotenEingabe
             Me.Refresh()
             Application.DoEvents()
 
+LadenBeendet:
             bolSYSKnotenGetOpen = False
 
             Application.DoEvents()

@@ -7,7 +7,7 @@ Partial Public Class frmKnotenEingabe
     ''' <summary>
     ''' Private fields are reachable from every part of this partial class, not only from this file.
     ''' </summary>
-    Private dsKnoten As DataSet
+    Private dsKnoten As New DataSet
     Private dsKnotenCopy As DataSet
     ''' <summary>
     ''' Declared As String despite its prefix, so it holds text. Any arithmetic or numeric
@@ -30,7 +30,7 @@ Partial Public Class frmKnotenEingabe
     'Wird TRUE gesetzt, wenn die Eingabe durch den Klick auf 'Aufbauen' von der Erstellung eines Knotens im FLS angestoßen wurde
     Public bolKnotenAufbau As Boolean
     'bemerkt den Formload, um Änderungen an den Kontrollen unmittelbar nach dem Start von Form AUS zu starten.
-    Private bolFirstStart As Boolean
+    Private bolFirstStart As Boolean = True
 #Region " Zeugs "
     ''' <summary>
     ''' Designer container. Components added to it are disposed together with it, so a component

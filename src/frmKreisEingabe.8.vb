@@ -54,6 +54,7 @@ Partial Public Class frmKreisEingabe
                 If bolKreuzungImport = True Then
                     If DSDatenlesen(strDatei, dsKnoten) = False Then
                         Me.Close()
+                        GoTo LadenBeendet
                     End If
                     Call DatenlesenVGPKWEinheit()
                     Call DatenlesenVGWartezeit()
@@ -80,6 +81,7 @@ Partial Public Class frmKreisEingabe
                 Call Datenleeren()
                 If DSDatenlesen(strDatei, dsKnoten) = False Then
                     Me.Close()
+                    GoTo LadenBeendet
                 End If
                 Call DatenlesenVGPKWEinheit()
                 Call DatenlesenVGWartezeit()
@@ -105,6 +107,7 @@ Partial Public Class frmKreisEingabe
             Me.Refresh()
             Application.DoEvents()
 
+LadenBeendet:
             bolSYSKnotenGetOpen = False
 
             Application.DoEvents()

@@ -450,7 +450,8 @@ Module modDatenlesen
     End Sub
     ''' <summary>
     ''' Reads a saved calculation into dsKnoten and brings it to the current shape, adding missing
-    ''' tables and columns with their defaults. It returns False only when the file cannot be read.
+    ''' tables and columns with their defaults. It returns False when the file cannot be read or was
+    ''' written by a newer version.
     ''' </summary>
     Public Function DSDatenlesen(ByVal strAktDatei As String, ByRef dsKnoten As DataSet) As Boolean
         Dim blnKnotenVersion As Boolean = False
@@ -461,8 +462,8 @@ Module modDatenlesen
         Dim blnKnotenKreisRelationen As Boolean = False
 
         ' The result starts as False so that the Exit Function in the read Catch reports failure.
-        ' Past the read, the function either returns True or throws, because the checks and
-        ' upgrade steps below run outside any Try.
+        ' Past the read, the function returns False for a newer version and otherwise True or
+        ' throws, because the checks and upgrade steps below run outside any Try.
         DSDatenlesen = blnKnotenVersion
 
 
@@ -533,6 +534,7 @@ Module modDatenlesen
             If Not (drRow("Magor") <= 3) Then
                 MsgBox("Die ausgewählte Berechnung wurde mit einer höheren Softwareversion erstellt," + vbCrLf + "und kann daher nicht geöffnet werden!", MsgBoxStyle.Critical)
                 dsKnoten.Dispose()
+                Exit Function
             End If
         Else
             ' A file without a KnotenVersion table is treated as the older format and upgraded in
