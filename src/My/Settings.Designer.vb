@@ -43,6 +43,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/RENBEDORService.asmx")> _
+        Public ReadOnly Property VeldeFen_RENBEDORService() As String
+            Get
+                Return CType(Me("VeldeFen_RENBEDORService"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
