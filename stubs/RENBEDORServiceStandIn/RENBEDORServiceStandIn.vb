@@ -6,8 +6,8 @@
 ' encoded with strClientInfoEncrypt the way frmKnotenUpdate decodes them, and dblFileSize the installer's size;
 ' an HTTP GET of that address gives the file.
 ' Start: RENBEDORServiceStandIn.exe <folder> [port, default 8731 as in the program's app.config]. It prints one line
-' "RENBEDORServiceStandIn listening on http://localhost:<port>/RENBEDORService.asmx" when ready and stops on Ctrl+C,
-' on kill or when its standard input closes.
+' "RENBEDORServiceStandIn listening on http://localhost:<port>/RENBEDORService.asmx" when ready and runs until Ctrl+C
+' or kill.
 Imports System.IO
 Imports System.Net
 Imports System.Threading
@@ -37,15 +37,10 @@ Module RENBEDORServiceStandIn
         objListener.Prefixes.Add("http://127.0.0.1:" & intPort & "/")
         objListener.Start()
 
-        Dim thrAnnehmen As New Thread(AddressOf Annehmen)
-        thrAnnehmen.IsBackground = True
-        thrAnnehmen.Start()
-
         Console.WriteLine("RENBEDORServiceStandIn listening on http://localhost:" & intPort & "/RENBEDORService.asmx")
 
-        ' Runs until standard input closes; Ctrl+C and kill end the process as usual.
-        Do While Console.In.ReadLine() IsNot Nothing
-        Loop
+        ' Runs until Ctrl+C or kill.
+        Annehmen()
     End Sub
 
     Private Sub Annehmen()
