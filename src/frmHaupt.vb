@@ -279,6 +279,7 @@ Public Class frmHaupt
                 End If
                 Call Application.DoEvents()
                 Call Application.Exit()
+                Exit Sub
             End If
 
             ' Lizenzstatus aufklären !!
@@ -396,8 +397,11 @@ Public Class frmHaupt
         Try
             ' Setzen der Registry
             Call SetFormStart()
-            Application.Exit()
-            Application.ExitThread()
+            ' Application.Exit closes this form again, so it is not called a second time from that close.
+            If e.CloseReason <> CloseReason.ApplicationExitCall Then
+                Application.Exit()
+                Application.ExitThread()
+            End If
         Catch ex As Exception
 
         End Try

@@ -4,6 +4,7 @@ Imports VB = Microsoft.VisualBasic
 Imports System.ComponentModel
 Public Class frmStartLizenz
     Dim aktAkzeptiert As Boolean = False
+    Dim bolBeenden As Boolean = False
   Private Sub butBeenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butBeenden.Click
     Me.Close()
     Application.Exit()
@@ -15,8 +16,10 @@ Public Class frmStartLizenz
     Me.Close()
   End Sub
   Private Sub frmStartLizenz_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
-    ' Any close without acceptance, including the window's close box, ends the program.
-    If Not aktAkzeptiert Then
+    ' Any close without acceptance, including the window's close box, ends the program. Application.Exit
+    ' closes this form again, and bolBeenden keeps that close from calling it once more.
+    If Not aktAkzeptiert And Not bolBeenden Then
+      bolBeenden = True
       System.Windows.Forms.Application.Exit()
     End If
   End Sub
