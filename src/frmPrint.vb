@@ -202,9 +202,9 @@ Public Class frmPrint
 
                     Case 5
                         If aktFRM.optR5Vorrang1.Checked Then
-                            c1r.Fields("txtR5Geometrie").Text = aktFRM.cmbR5Aufweitung.SelectedText & "mit Vorrang geben"
+                            c1r.Fields("txtR5Geometrie").Text = aktFRM.cmbR5Aufweitung.Text & " mit Vorrang geben"
                         Else
-                            c1r.Fields("txtR5Geometrie").Text = aktFRM.cmbR5Aufweitung.SelectedText & "mit Stop"
+                            c1r.Fields("txtR5Geometrie").Text = aktFRM.cmbR5Aufweitung.Text & " mit Stop"
                         End If
                     Case 6
                         If aktFRM.chkR6Insel.Checked Then
@@ -244,9 +244,9 @@ Public Class frmPrint
                         c1r.Fields("txtR10Geometrie").Text = " "
                     Case 11
                         If aktFRM.optR11Vorrang1.Checked Then
-                            c1r.Fields("txtR11Geometrie").Text = aktFRM.cmbR11Aufweitung.SelectedText & "mit Vorrang geben"
+                            c1r.Fields("txtR11Geometrie").Text = aktFRM.cmbR11Aufweitung.Text & " mit Vorrang geben"
                         Else
-                            c1r.Fields("txtR11Geometrie").Text = aktFRM.cmbR11Aufweitung.SelectedText & "mit Stop"
+                            c1r.Fields("txtR11Geometrie").Text = aktFRM.cmbR11Aufweitung.Text & " mit Stop"
                         End If
                     Case 12
                         If aktFRM.chkR12Insel.Checked Then
