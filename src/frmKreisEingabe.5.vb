@@ -235,6 +235,8 @@ Partial Public Class frmKreisEingabe
         ' All refills run only after the arm, relation and result rows hold the new count.
         makeAnzahlDataDetail(intAnzahAlt, intAnzahlNeu)
         ListfillBemessungGesamt(intAnzahlNeu)
+        ' The rebuilt matrix starts with zeros; the kept relations' volumes go back into it.
+        MakeWriteBackAllBemessungGesamt()
         dgListeMakeFormat()
         'zuerst die Ergebnistabelle anpassen
         MakeErgebnisRows(intAnzahlNeu)

@@ -338,8 +338,9 @@ Partial Public Class frmKreisEingabe
 
             ' The grid position maps to the arm pair: row index + 1 is the from-arm and column
             ' index − 1 is the to-arm, because column 0 holds no arm. Row 2, column 2 therefore
-            ' means arm 3 to arm 1. Inserting or reordering columns shifts every mapping.
-            MakeBemessungGesamtCalc(e.Cell.Value, e.Cell.Row.Index + 1, e.Cell.Column.Index - 1)
+            ' means arm 3 to arm 1. Inserting or reordering columns shifts every mapping. An emptied
+            ' cell (the editor is Nullable) counts as 0 vehicles, as in the detail grid.
+            MakeBemessungGesamtCalc(If(IsDBNull(e.Cell.Value), 0, e.Cell.Value), e.Cell.Row.Index + 1, e.Cell.Column.Index - 1)
             MakeErgebnisDaten()
         End If
 

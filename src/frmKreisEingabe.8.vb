@@ -53,7 +53,7 @@ Partial Public Class frmKreisEingabe
                 Call Datenleeren()
                 If bolKreuzungImport = True Then
                     If DSDatenlesen(strDatei, dsKnoten) = False Then
-                        Me.Close()
+                        ' The form closes after LadenBeendet (bolKnotenAufbau stays True).
                         GoTo LadenBeendet
                     End If
                     Call DatenlesenVGPKWEinheit()
@@ -80,7 +80,6 @@ Partial Public Class frmKreisEingabe
             Else 'Knoten aus Datei aufbauen
                 Call Datenleeren()
                 If DSDatenlesen(strDatei, dsKnoten) = False Then
-                    Me.Close()
                     GoTo LadenBeendet
                 End If
                 Call DatenlesenVGPKWEinheit()
@@ -117,6 +116,13 @@ LadenBeendet:
                 Application.DoEvents()
                 aktfrmHaupt.Enabled = True
                 Application.DoEvents()
+            End If
+            ' A file that could not be read closes the form, without asking as there is no input
+            ' to discard. Only now: mono ignores Close while the MDI parent is disabled.
+            If bolKnotenAufbau Then
+                Me.butSchreiben.Enabled = False
+                Me.Close()
+                Exit Sub
             End If
             Me.Focus()
             butBeenden.Focus()

@@ -13,9 +13,12 @@ Partial Class frmSplashkl
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents lblNachrichten As System.Windows.Forms.Label
+    Friend WithEvents timSchliessen As System.Windows.Forms.Timer
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.lblNachrichten = New System.Windows.Forms.Label()
+        Me.timSchliessen = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'lblNachrichten
@@ -24,6 +27,11 @@ Partial Class frmSplashkl
         Me.lblNachrichten.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold)
         Me.lblNachrichten.Name = "lblNachrichten"
         Me.lblNachrichten.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'timSchliessen
+        '
+        Me.timSchliessen.Enabled = True
+        Me.timSchliessen.Interval = 100
         '
         'frmSplashkl
         '

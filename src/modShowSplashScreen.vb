@@ -1,12 +1,11 @@
-Imports System.Threading
 Module modShowSplashScreen
-    Dim myThread As Thread
 
+    ''' <summary>
+    ''' Shows the small splash window while a document opens. It is shown on the caller's thread:
+    ''' mono's drawing is not thread-safe, and a splash drawn on a thread of its own corrupted the
+    ''' native heap. The splash closes itself once bolSYSKnotenGetOpen turns False.
+    ''' </summary>
     Public Sub OpenSplashScreenBGW()
-        myThread = New Thread(AddressOf MakeSplashScreenThread)
-        myThread.Start()
-    End Sub
-    Private Sub MakeSplashScreenThread()
         Dim formSplash As frmSplashkl
         formSplash = New frmSplashkl
 
@@ -16,14 +15,6 @@ Module modShowSplashScreen
         formSplash.lblNachrichten.Refresh()
         Application.DoEvents()
         formSplash.Refresh()
-        ' The splash form is created on this thread, so only this loop pumps its messages; it
-        ' closes once bolSYSKnotenGetOpen turns False.
-        While bolSYSKnotenGetOpen = True
-            Application.DoEvents()
-        End While
-        formSplash.Close()
-        myThread.Abort()
-        myThread = Nothing
     End Sub
    
 End Module

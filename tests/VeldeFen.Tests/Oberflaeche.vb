@@ -50,7 +50,7 @@ Public Class Dialoge
     Public ReadOnly Meldungen As New List(Of String)
     Public ReadOnly Unerwartet As New List(Of String)
     Public MeldungAntwort As DialogResult = DialogResult.OK
-    Private ReadOnly aktionen As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly aktionen As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly gesehen As New Dictionary(Of Form, Date)
     Private ReadOnly bedient As New HashSet(Of Form)
     Private WithEvents timPruefen As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -60,7 +60,18 @@ Public Class Dialoge
     End Sub
 
     Public Sub Bei(Of T As Form)(ByVal aktion As Action(Of T))
-        aktionen.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) aktion(CType(f, T))))
+        aktionen.Add(New KeyValuePair(Of String, Action(Of Form))(GetType(T).FullName, Sub(f) aktion(CType(f, T))))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next open or save file dialog (mono draws it as a form of its own) with a file name.
+    ''' </summary>
+    Public Sub BeiDatei(ByVal strDatei As String)
+        aktionen.Add(New KeyValuePair(Of String, Action(Of Form))("System.Windows.Forms.CommonDialog+DialogForm",
+            Sub(f)
+                f.Controls.OfType(Of ComboBox)().Last(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = strDatei
+                CType(f.AcceptButton, Button).PerformClick()
+            End Sub))
     End Sub
 
     Private Sub timPruefen_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timPruefen.Tick
@@ -69,7 +80,7 @@ Public Class Dialoge
                 Meldungen.Add(CStr(frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)))
                 frm.DialogResult = MeldungAntwort
             ElseIf frm.Modal AndAlso frm.Visible AndAlso Not bedient.Contains(frm) Then
-                Dim i As Integer = aktionen.FindIndex(Function(a) a.Key Is frm.GetType())
+                Dim i As Integer = aktionen.FindIndex(Function(a) a.Key = frm.GetType().FullName)
                 If i >= 0 Then
                     Dim aktion As Action(Of Form) = aktionen(i).Value
                     aktionen.RemoveAt(i)
