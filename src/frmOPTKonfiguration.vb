@@ -36,6 +36,8 @@ Public Class frmOPTKonfiguration
             settings.PROXYParameter.ProxyAuthType = Me.numProxyAuthType.Value
 
             settingsMgr.Save(settings, settingsfile)
+            ' The next service call uses the new values, whichever window opened this one.
+            GetProxydaten()
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.GetType.ToString & " " & ex.Message, MsgBoxStyle.Critical)

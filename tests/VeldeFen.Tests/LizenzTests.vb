@@ -85,7 +85,7 @@ Public Class LizenzTests
             End Using
         End Using
 
-        GetProxydaten()
+        ' OK has read them back with GetProxydaten.
         Assert.Equal("http://proxy.local:3128", strSYSProxyServer)
         Assert.Equal("benutzer", strSYSProxyUser)
         Assert.Equal("geheim", strSYSProxyPassword)
