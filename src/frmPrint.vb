@@ -48,8 +48,9 @@ Public Class frmPrint
             Exit Sub
 
         Else
-            ' Opens the running executable to read the layouts embedded in it.
-            a = Reflection.Assembly.LoadFrom(Application.ExecutablePath)
+            ' The layouts are embedded in the program's own assembly (the running executable; not
+            ' so when a test host runs the program's forms).
+            a = GetType(frmPrint).Assembly
             ' optKreuzung1 selects the four-arm layout; otherwise the T-junction layout is loaded.
             ' Both resources must hold a report named "Knotenpunkte".
             If aktFRM.optKreuzung1.Checked Then

@@ -57,7 +57,7 @@ Public Class frmPrintKreis
         ' One embedded XML definition holds both report layouts: "Knotenpunkte" for the main page
         ' and "Bemessung" for the arm subreport. If the resource name does not match, the stream
         ' is Nothing and the Load below throws.
-        Dim thisAssembly = System.Reflection.Assembly.LoadFrom(Application.ExecutablePath)
+        Dim thisAssembly = GetType(frmPrintKreis).Assembly
         Dim resourceStream = thisAssembly.GetManifestResourceStream("VeldeFen.fsvkreis1.xml")
         'Load an XML document (DocumentDefinition)
         xmlA = New XmlDocument

@@ -155,6 +155,30 @@ Public Class KreisTests
     End Sub
 
     <Fact>
+    Public Sub DruckvorschauZeigtArmergebnisseUndRelationen()
+        Dim frm As frmKreisEingabe = Neu()
+        VolumenEingeben(frm, intVolumen, "RXPKW")
+        Dim strFelder() As String = Nothing
+        Dim relationen As DataView = Nothing
+        dlg.Bei(Of frmPrintKreis)(
+            Sub(f)
+                strFelder = {"txtKreuzung", "txtLFQE1", "txtLFLE1", "txtLFQUAL4"}.Select(Function(n) f.c1r.Fields(n).Text).ToArray()
+                relationen = CType(f.c1r.Fields("subLageUndGeo").Subreport.DataSource.Recordset, DataView)
+                f.Close()
+            End Sub)
+        frm.butDrucken.PerformClick()
+        Assert.Empty(dlg.Unerwartet)
+
+        Assert.Equal({"Kreisverkehr, 4 Arme", "350", "1060", "gut"}, strFelder)
+        ' The subreport lists the relations in IDPos order, 1→3 carrying its 200 PKW.
+        Assert.Equal(16, relationen.Count)
+        Dim zeile As DataRowView = relationen.Cast(Of DataRowView)().Single(Function(r) r("IDArmVon") = 1 And r("IDArmZu") = 3)
+        Assert.Equal(200L, zeile("RXPKW"))
+        dlg.MeldungAntwort = DialogResult.Yes
+        Schliessen(frm)
+    End Sub
+
+    <Fact>
     Public Sub GesamtverkehrsstaerkenInDerMatrixErgebenDieLeistungsfaehigkeitJeArm()
         Dim frm As frmKreisEingabe = Neu()
         Dim grd As DataGridView = Gesamteingabe(frm)

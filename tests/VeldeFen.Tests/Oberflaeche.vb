@@ -63,6 +63,16 @@ Public Class Dialoge
         aktionen.Add(New KeyValuePair(Of String, Action(Of Form))(GetType(T).FullName, Sub(f) aktion(CType(f, T))))
     End Sub
 
+    ''' <summary>Runs an action on a dialog; when it fails, the failure is recorded and the dialog closed.</summary>
+    Private Sub Ausfuehren(ByVal aktion As Action(Of Form), ByVal frm As Form)
+        Try
+            aktion(frm)
+        Catch ex As Exception
+            Unerwartet.Add(frm.GetType().Name & ": " & ex.ToString())
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Answers the next open or save file dialog (mono draws it as a form of its own) with a file name.
     ''' </summary>
@@ -85,7 +95,7 @@ Public Class Dialoge
                     Dim aktion As Action(Of Form) = aktionen(i).Value
                     aktionen.RemoveAt(i)
                     bedient.Add(frm)
-                    frm.BeginInvoke(aktion, frm)
+                    frm.BeginInvoke(New Action(Of Action(Of Form), Form)(AddressOf Ausfuehren), aktion, frm)
                 ElseIf Not gesehen.ContainsKey(frm) Then
                     gesehen(frm) = Now
                 ElseIf Now > gesehen(frm).AddSeconds(5) Then
