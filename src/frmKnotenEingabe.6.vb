@@ -31,11 +31,11 @@ Partial Public Class frmKnotenEingabe
 		' a close request.
 		If (nAnzahlArme > 4) Then
 			MessageBox.Show("Der Kreisverkehr hat " & nAnzahlArme & " Arme und kann daher nicht in eine Kreuzung umgewandelt werden.", "Umwandlung nicht möglich!", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-			Me.Close()
+			LadenAbbrechen()
 			Exit Sub
 		ElseIf (nAnzahlArme < 3) Then
 			MessageBox.Show("Der Anzahl der Kreisverkehrsarme konnte nicht ausgelesen werden.", "Umwandlung nicht möglich!", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-			Me.Close()
+			LadenAbbrechen()
 			Exit Sub
 		End If
 

@@ -181,7 +181,8 @@ Partial Public Class frmKnotenEingabe
         ' SelectedValue can only find a match once the list is filled. Datenleeren fills both
         ' lists through its subDropDown calls, so it has to run before this.
         cmbIDStrassenkategorie.SelectedValue = _dr("IDStrassenkategorie")
-        cmbVP.SelectedValue = _dr("VP")
+        ' VP is stored as Single, the list values are Int16; mono matches SelectedValue by type.
+        cmbVP.SelectedValue = CShort(_dr("VP"))
         txtVA.Text = Format(Val(Replace(_dr("VA"), ",", ".")), "0.00")
         txtd.Text = Format(Val(Replace(_dr("d"), ",", ".")), "0.00")
         txtK.Text = Format(Val(Replace(_dr("K"), ",", ".")), "0.00")

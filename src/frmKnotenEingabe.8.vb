@@ -121,7 +121,7 @@ Partial Public Class frmKnotenEingabe
                     '*******************************
 
                     If Not modDatenlesen.DSDatenlesen(strDatei, dsKnoten) Then
-                        Me.Close()
+                        LadenAbbrechen()
                         GoTo LadenBeendet
                     End If
 
@@ -173,7 +173,7 @@ Partial Public Class frmKnotenEingabe
                 ' A junction read from a file is calculated immediately so results are shown. It
                 ' counts as unchanged until the user edits something.
                 If Not modDatenlesen.DSDatenlesen(strDatei, dsKnoten) Then
-                    Me.Close()
+                    LadenAbbrechen()
                     GoTo LadenBeendet
                 End If
                 Datenlesen()
@@ -221,6 +221,16 @@ LadenBeendet:
 
         End If 'bolfirststart
 
+    End Sub
+
+    ''' <summary>
+    ''' Closes the form when a file is refused while it loads. Nothing was entered, so the close does
+    ''' not ask; the main window is enabled first, as mono ignores Close on a child of a disabled one.
+    ''' </summary>
+    Private Sub LadenAbbrechen()
+        butSchreiben.Enabled = False
+        If Not IsNothing(aktfrmHaupt) Then aktfrmHaupt.Enabled = True
+        Me.Close()
     End Sub
 
     Private Sub frmKnotenEingabe_Load(ByVal sender As Object, _
