@@ -149,6 +149,31 @@ Public Class KreuzungTests
     End Sub
 
     <Fact>
+    Public Sub DruckvorschauZeigtDieErgebnisseDerKreuzungUndDerTKreuzung()
+        Dim frm As frmKnotenEingabe = Neu()
+        Eingeben(frm, "PKW", intPKW)
+        frm.cmbR5Aufweitung.SelectedIndex = 1
+        For Each bolT As Boolean In {False, True}
+            frm.optKreuzung2.Checked = bolT
+            Dim strFelder() As String = Nothing
+            Dim strGeometrie As String = Nothing
+            dlg.Bei(Of frmPrint)(
+                Sub(f)
+                    strFelder = {"txtKreuzung", "lstEinzelstroeme0100", "lstEinzelstroeme0105", "lstEinzelstroeme0110"}.Select(Function(n) f.c1r.Fields(n).Text).ToArray()
+                    If Not bolT Then strGeometrie = f.c1r.Fields("txtR5Geometrie").Text
+                    f.Close()
+                End Sub)
+            ' Unsaved input is calculated before the preview opens.
+            frm.butDrucken.PerformClick()
+            Assert.Empty(dlg.Unerwartet)
+            Dim strErster() As String = Zeile(frm.lstEinzelstroeme, frm.lstEinzelstroeme.Items(0).Text)
+            Assert.Equal({If(bolT, "T-Kreuzung, innerorts", "Kreuzung, innerorts"), strErster(0), strErster(5), strErster(10)}, strFelder)
+            If Not bolT Then Assert.Equal("Aufgeweitete Zufahrt mit Vorrang geben", strGeometrie)
+        Next
+        Schliessen(frm)
+    End Sub
+
+    <Fact>
     Public Sub LinksabbiegestreifenMitGenugPlaetzenLassenStrom1Und7AlleinBewerten()
         Dim frm As frmKnotenEingabe = Neu()
         Eingeben(frm, "PKW", intPKW)
