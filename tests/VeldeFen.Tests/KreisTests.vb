@@ -6,44 +6,17 @@ Imports System.Reflection
 ''' new roundabout, arm count, volumes and results, .knx save and open, .kno import, parameters, close.
 ''' </summary>
 Public Class KreisTests
-    Implements IDisposable
+    Inherits MitHauptfenster
 
     ' The example of the issue: PKW/h per relation (from, to, PKW); 20 LKW more on 1→3, 200 pedestrians on arm 2.
     Private Shared ReadOnly intVolumen(,) As Integer = {{1, 2, 100}, {1, 3, 200}, {1, 4, 50}, {2, 3, 80}, {2, 4, 150}, {2, 1, 60},
                                                          {3, 4, 120}, {3, 1, 250}, {3, 2, 40}, {4, 1, 90}, {4, 2, 70}, {4, 3, 30}}
 
-    Private ReadOnly frmAlt As frmHaupt = aktfrmHaupt
-    Private ReadOnly haupt As New frmHaupt
-    Private ReadOnly dlg As New Dialoge
-    Private ReadOnly strOrdner As String = Path.Combine(Path.GetTempPath(), "KreisTests-" & Path.GetRandomFileName())
-
-    Public Sub New()
-        ' Shown as after the licence check: the start timer does nothing more.
-        haupt.GetType().GetField("bolFirsttime", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(haupt, False)
-        haupt.Show()
-        Directory.CreateDirectory(strOrdner)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        dlg.Dispose()
-        haupt.Dispose()
-        aktfrmHaupt = frmAlt
-        Directory.Delete(strOrdner, True)
-        Assert.False(bolSYSKnotenGetOpen)
-    End Sub
-
-    ''' <summary>Waits until the form has loaded, the splash is gone and the main window is enabled again.</summary>
-    Private Function Geladen() As frmKreisEingabe
-        Warten(Function() haupt.MdiChildren.Length = 1 AndAlso Not bolSYSKnotenGetOpen AndAlso haupt.Enabled)
-        Warten(Function() Not Application.OpenForms.OfType(Of frmSplashkl)().Any())
-        Return CType(haupt.MdiChildren(0), frmKreisEingabe)
-    End Function
-
     ''' <summary>New roundabout: frmHaupt's menu opens frmNeuAuswahl, whose button opens the form.</summary>
     Private Function Neu(Optional ByVal intArme As Integer = 4) As frmKreisEingabe
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreis.PerformClick())
         Aufrufen(haupt, "mnuDateiNeu")
-        Dim frm As frmKreisEingabe = Geladen()
+        Dim frm As frmKreisEingabe = Geladen(Of frmKreisEingabe)()
         ArmeWaehlen(frm, intArme)
         Return frm
     End Function
@@ -52,7 +25,7 @@ Public Class KreisTests
     Private Function Oeffnen(ByVal strMenue As String, ByVal strDatei As String) As frmKreisEingabe
         dlg.BeiDatei(strDatei)
         Aufrufen(haupt, strMenue)
-        Return Geladen()
+        Return Geladen(Of frmKreisEingabe)()
     End Function
 
     Private Shared Function Grid(ByVal frm As frmKreisEingabe, ByVal strName As String) As DataGridView

@@ -6,43 +6,16 @@ Imports System.Reflection
 ''' new crossing, calculation, .kno save and open, .knx import, standard parameters, close.
 ''' </summary>
 Public Class KreuzungTests
-    Implements IDisposable
+    Inherits MitHauptfenster
 
     ' The example of the issue: cars only, streams 1 to 12.
     Private Shared ReadOnly intPKW() As Integer = {50, 400, 50, 20, 30, 40, 60, 500, 40, 20, 30, 40}
-
-    Private ReadOnly frmAlt As frmHaupt = aktfrmHaupt
-    Private ReadOnly haupt As New frmHaupt
-    Private ReadOnly dlg As New Dialoge
-    Private ReadOnly strOrdner As String = Path.Combine(Path.GetTempPath(), "KreuzungTests-" & Path.GetRandomFileName())
-
-    Public Sub New()
-        ' Shown as after the licence check: the start timer does nothing more.
-        haupt.GetType().GetField("bolFirsttime", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(haupt, False)
-        haupt.Show()
-        Directory.CreateDirectory(strOrdner)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        dlg.Dispose()
-        haupt.Dispose()
-        aktfrmHaupt = frmAlt
-        Directory.Delete(strOrdner, True)
-        bolSYSKnotenGetOpen = False
-    End Sub
-
-    ''' <summary>Waits until the form has loaded, the splash is gone and the main window is enabled again.</summary>
-    Private Function Geladen() As frmKnotenEingabe
-        Warten(Function() haupt.MdiChildren.Length = 1 AndAlso Not bolSYSKnotenGetOpen AndAlso haupt.Enabled)
-        Warten(Function() Not Application.OpenForms.OfType(Of frmSplashkl)().Any())
-        Return CType(haupt.MdiChildren(0), frmKnotenEingabe)
-    End Function
 
     ''' <summary>New crossing: frmHaupt's menu opens frmNeuAuswahl, whose button opens the form.</summary>
     Private Function Neu() As frmKnotenEingabe
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreuz.PerformClick())
         Aufrufen(haupt, "mnuDateiNeu")
-        Return Geladen()
+        Return Geladen(Of frmKnotenEingabe)()
     End Function
 
     ''' <summary>Opens a file through the menu item of frmHaupt, with the file dialog answered.</summary>
@@ -215,7 +188,7 @@ Public Class KreuzungTests
         Schliessen(frm)
 
         Oeffnen("mnuDateiKreuzOeffnen", strDatei)
-        frm = Geladen()
+        frm = Geladen(Of frmKnotenEingabe)()
         Assert.Equal(intPKW.Select(Function(i) CStr(i)), Werte(frm, "PKW"))
         Assert.Equal({"Test", "Hauptstraße"}, {frm.txtKnotenpunkt.Text, frm.txsR2Name.Text})
         Assert.Equal(strErgebnisse, Inhalt(frm))
@@ -227,7 +200,7 @@ Public Class KreuzungTests
     <Fact>
     Public Sub KreisverkehrWirdAlsKreuzungGeoeffnetUndBerechnet()
         Oeffnen("mnuDateiKreisAlsKreuzOeffnen", Kreisdatei(4, 1))
-        Dim frm As frmKnotenEingabe = Geladen()
+        Dim frm As frmKnotenEingabe = Geladen(Of frmKnotenEingabe)()
 
         ' R1 = 1→4, R2 = 1→3, R3 = 1→2, R4 = 2→1 … R12 = 4→1.
         Assert.Equal({"104", "103", "102", "201", "204", "203", "302", "301", "304", "403", "402", "401"}, Werte(frm, "PKW"))
@@ -243,7 +216,7 @@ Public Class KreuzungTests
     <Fact>
     Public Sub KreisverkehrMitDreiArmenUndGesamtverkehrWirdTKreuzung()
         Oeffnen("mnuDateiKreisAlsKreuzOeffnen", Kreisdatei(3, 2))
-        Dim frm As frmKnotenEingabe = Geladen()
+        Dim frm As frmKnotenEingabe = Geladen(Of frmKnotenEingabe)()
 
         Assert.True(frm.optKreuzung2.Checked)
         Assert.True(frm.optFahrzeugeingabe2.Checked)

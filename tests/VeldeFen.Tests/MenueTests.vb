@@ -9,35 +9,26 @@ Imports Microsoft.Win32
 ''' does (MakeMenu with bolSYSAppLizenzGueltig) and clicks the menu entries as a user would.
 ''' </summary>
 Public Class MenueTests
-    Implements IDisposable
-
-    Private ReadOnly frmHaupt As frmHaupt
-    Private ReadOnly dlg As New Dialoge
+    Inherits MitHauptfenster
 
     Public Sub New()
-        frmHaupt = New frmHaupt
-        ' The licence check of the first timer tick has run.
-        frmHaupt.GetType().GetField("bolFirsttime", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frmHaupt, False)
-        frmHaupt.Show()
         bolSYSAppLizenzGueltig = True
-        Aufrufen(frmHaupt, "MakeMenu", bolSYSAppLizenzGueltig)
+        Aufrufen(haupt, "MakeMenu", bolSYSAppLizenzGueltig)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         dlg.MeldungAntwort = DialogResult.Yes
-        For Each frm As Form In frmHaupt.MdiChildren
+        For Each frm As Form In haupt.MdiChildren
             frm.Close()
         Next
-        frmHaupt.Dispose()
-        dlg.Dispose()
         bolSYSAppLizenzGueltig = False
-        aktfrmHaupt = Nothing
+        MyBase.Dispose()
     End Sub
 
     ''' <summary>The menu entry of a tool, found by its caption.</summary>
     Private Function Eintrag(ByVal strKey As String) As ToolStripMenuItem
-        Dim strCaption As String = frmHaupt.MainUltraToolbarsManager.Tools(strKey).SharedProps.Caption
-        Dim offen As New Stack(Of ToolStripItem)(frmHaupt.MainMenuStrip.Items.Cast(Of ToolStripItem)())
+        Dim strCaption As String = haupt.MainUltraToolbarsManager.Tools(strKey).SharedProps.Caption
+        Dim offen As New Stack(Of ToolStripItem)(haupt.MainMenuStrip.Items.Cast(Of ToolStripItem)())
         Do While offen.Count > 0
             Dim item As ToolStripMenuItem = TryCast(offen.Pop(), ToolStripMenuItem)
             If item Is Nothing Then Continue Do
@@ -53,19 +44,15 @@ Public Class MenueTests
         Eintrag(strKey).PerformClick()
     End Sub
 
-    Private Sub WartenGeladen(Of T As Form)()
-        Warten(Function() frmHaupt.MdiChildren.OfType(Of T)().Any() AndAlso Not bolSYSKnotenGetOpen AndAlso frmHaupt.Enabled)
-    End Sub
-
     <Fact>
     Public Sub NeuOeffnetKreuzungUndKreisverkehrImHauptfenster()
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreuz.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKnotenEingabe)()
+        Geladen(Of frmKnotenEingabe)()
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreis.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKreisEingabe)()
-        Assert.Equal(2, frmHaupt.MdiChildren.Length)
+        Geladen(Of frmKreisEingabe)()
+        Assert.Equal(2, haupt.MdiChildren.Length)
         Assert.Empty(dlg.Meldungen)
     End Sub
 
@@ -73,32 +60,32 @@ Public Class MenueTests
     Public Sub FensterWerdenAngeordnetUndGeschlossen()
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreuz.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKnotenEingabe)()
+        Geladen(Of frmKnotenEingabe)()
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreis.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKreisEingabe)()
+        Geladen(Of frmKreisEingabe)()
 
         ' The arranging keys have no menu entry; they are raised as ToolClick raises them.
         For Each strKey As String In {"mnuFensterueberlappend", "mnuFensteruntereinander", "mnuFensternebeneinander"}
-            For Each frm As Form In frmHaupt.MdiChildren
+            For Each frm As Form In haupt.MdiChildren
                 frm.WindowState = FormWindowState.Normal
                 frm.SetBounds(0, 0, 100, 100)
             Next
             Dim e As ToolClickEventArgs = Activator.CreateInstance(GetType(ToolClickEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {New ButtonTool(strKey)}, Nothing)
-            Aufrufen(frmHaupt, "MainUltraToolbarsManager_ToolClick", frmHaupt.MainUltraToolbarsManager, e)
-            Assert.NotEqual(frmHaupt.MdiChildren(0).Bounds, frmHaupt.MdiChildren(1).Bounds)
+            Aufrufen(haupt, "MainUltraToolbarsManager_ToolClick", haupt.MainUltraToolbarsManager, e)
+            Assert.NotEqual(haupt.MdiChildren(0).Bounds, haupt.MdiChildren(1).Bounds)
         Next
 
-        frmHaupt.MdiChildren(0).Activate()
+        haupt.MdiChildren(0).Activate()
         Klicken("mnuDateiSchlieszen")
         Pumpen()
-        Assert.Single(frmHaupt.MdiChildren)
+        Assert.Single(haupt.MdiChildren)
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreuz.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKnotenEingabe)()
+        Geladen(Of frmKnotenEingabe)()
         Klicken("mnuFensterAlle")
         Pumpen()
-        Assert.Empty(frmHaupt.MdiChildren)
+        Assert.Empty(haupt.MdiChildren)
     End Sub
 
     <Fact>
@@ -106,17 +93,17 @@ Public Class MenueTests
         ' Files of both kinds, saved by the input forms.
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreuz.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKnotenEingabe)()
+        Geladen(Of frmKnotenEingabe)()
         dlg.Bei(Of frmNeuAuswahl)(Sub(f) f.butKreis.PerformClick())
         Klicken("mnuDateiNeu")
-        WartenGeladen(Of frmKreisEingabe)()
-        Dim strKno As String = Path.Combine(Path.GetTempPath(), "MenueTest.kno")
-        Dim strKnx As String = Path.Combine(Path.GetTempPath(), "MenueTest.knx")
-        Dim kreuzung As frmKnotenEingabe = frmHaupt.MdiChildren.OfType(Of frmKnotenEingabe)().First()
+        Geladen(Of frmKreisEingabe)()
+        Dim strKno As String = Path.Combine(strOrdner, "MenueTest.kno")
+        Dim strKnx As String = Path.Combine(strOrdner, "MenueTest.knx")
+        Dim kreuzung As frmKnotenEingabe = haupt.MdiChildren.OfType(Of frmKnotenEingabe)().First()
         kreuzung.txtKnotenpunkt.Text = "MenueTest"
         dlg.BeiDatei(strKno)
         kreuzung.butSchreiben.PerformClick()
-        Dim kreis As frmKreisEingabe = frmHaupt.MdiChildren.OfType(Of frmKreisEingabe)().First()
+        Dim kreis As frmKreisEingabe = haupt.MdiChildren.OfType(Of frmKreisEingabe)().First()
         kreis.txtKnotenpunkt.Text = "MenueTest"
         CType(Feld(kreis, "_cmbAnzahlRelationen"), Infragistics.Win.UltraWinEditors.UltraComboEditor).Value = 4
         dlg.BeiDatei(strKnx)
@@ -134,16 +121,14 @@ Public Class MenueTests
         For Each fall In faelle
             dlg.BeiDatei(fall.Item2)
             Klicken(fall.Item1)
-            Warten(Function() frmHaupt.MdiChildren.Any(Function(f) f.GetType() Is fall.Item3) AndAlso Not bolSYSKnotenGetOpen AndAlso frmHaupt.Enabled)
-            Dim frm As Form = frmHaupt.MdiChildren.Single()
+            Warten(Function() haupt.MdiChildren.Any(Function(f) f.GetType() Is fall.Item3) AndAlso Not bolSYSKnotenGetOpen AndAlso haupt.Enabled)
+            Dim frm As Form = haupt.MdiChildren.Single()
             Assert.Equal(fall.Item2, CStr(Feld(frm, "strDatei")))
             dlg.MeldungAntwort = DialogResult.Yes
             frm.Close()
             Pumpen()
         Next
-        Assert.Empty(frmHaupt.MdiChildren)
-        File.Delete(strKno)
-        File.Delete(strKnx)
+        Assert.Empty(haupt.MdiChildren)
     End Sub
 
     <Fact>
@@ -187,8 +172,6 @@ Public Class MenueTests
 
     <Fact>
     Public Sub AgbWirdMitDemProgrammFuerPdfGeoeffnet()
-        Dim strOrdner As String = Path.Combine(Path.GetTempPath(), "VeldeFenAgb")
-        Directory.CreateDirectory(strOrdner)
         Dim strProgramm As String = Path.Combine(strOrdner, "oeffnen.sh")
         File.WriteAllText(strProgramm, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & strOrdner & "/geoeffnet""" & vbLf)
         Shell("chmod +x """ & strProgramm & """", AppWinStyle.Hide, True)
@@ -205,7 +188,6 @@ Public Class MenueTests
         Finally
             Registry.ClassesRoot.DeleteSubKeyTree("VeldeFenTest.pdf")
             If strAlterTyp Is Nothing Then Registry.ClassesRoot.DeleteSubKeyTree(".pdf") Else keyEndung.SetValue("", strAlterTyp)
-            Directory.Delete(strOrdner, True)
         End Try
     End Sub
 End Class

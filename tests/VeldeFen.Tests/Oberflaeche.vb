@@ -112,3 +112,37 @@ Public Class Dialoge
         timPruefen.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' Base of the tests behind the licence check: the main window shown as after the start's licence
+''' check (its start timer does nothing more), the dialog watcher and a temp folder of the test.
+''' </summary>
+Public MustInherit Class MitHauptfenster
+    Implements IDisposable
+
+    Private ReadOnly frmAlt As frmHaupt = aktfrmHaupt
+    Protected ReadOnly haupt As New frmHaupt
+    Protected ReadOnly dlg As New Dialoge
+    Protected ReadOnly strOrdner As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "VeldeFenTests-" & System.IO.Path.GetRandomFileName())
+
+    Public Sub New()
+        haupt.GetType().GetField("bolFirsttime", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(haupt, False)
+        haupt.Show()
+        System.IO.Directory.CreateDirectory(strOrdner)
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        dlg.Dispose()
+        haupt.Dispose()
+        aktfrmHaupt = frmAlt
+        System.IO.Directory.Delete(strOrdner, True)
+        Assert.False(bolSYSKnotenGetOpen)
+    End Sub
+
+    ''' <summary>Waits until a form of that type has loaded, the splash is gone and the main window is enabled again.</summary>
+    Protected Function Geladen(Of T As Form)() As T
+        Warten(Function() haupt.MdiChildren.OfType(Of T)().Any() AndAlso Not bolSYSKnotenGetOpen AndAlso haupt.Enabled)
+        Warten(Function() Not Application.OpenForms.OfType(Of frmSplashkl)().Any())
+        Return haupt.MdiChildren.OfType(Of T)().Last()
+    End Function
+End Class
