@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' The roundabout form frmKreisEingabe (RVS 03.05.14) as frmNeuAuswahl and frmHaupt open it:

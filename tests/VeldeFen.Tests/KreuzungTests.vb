@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' The crossing form frmKnotenEingabe (RVS 03.05.12) as frmNeuAuswahl and frmHaupt open it:
