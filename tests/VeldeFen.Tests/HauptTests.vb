@@ -82,4 +82,22 @@ Public Class HauptTests
             Assert.Equal(bolAkzeptieren, bolHauptOffen)
         Next
     End Sub
+
+    <Fact>
+    Public Sub BeendenSchliesstDasProgrammUndSpeichertDieFensterlage()
+        AufEigenemThread(
+            Sub()
+                Dim frm As New frmHaupt
+                ' Shown as after the licence check.
+                frm.GetType().GetField("bolFirsttime", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(frm, False)
+                AddHandler frm.Shown,
+                    Sub()
+                        frm.SetBounds(60, 50, 640, 480)
+                        Dim beenden As ToolStripItem = frm.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)()).First(Function(i) i.Text = "Beenden")
+                        frm.BeginInvoke(New Action(AddressOf beenden.PerformClick))
+                    End Sub
+                Application.Run(frm)
+            End Sub)
+        Assert.EndsWith("|0|50|60|640|480", RegDatenlesenStart())
+    End Sub
 End Class
