@@ -183,6 +183,9 @@ Namespace Global.Infragistics.Win.UltraWinTabControl
                 If gleich AndAlso TabPages(i) IsNot soll(i) Then gleich = False
             Next
             If Not gleich Then
+                ' The focus leaves the pages first: mono would hand it from a page taken out to this control while it
+                ' has no page, and fail there.
+                If ContainsFocus Then Focus()
                 _abgleich = True
                 SuspendLayout()
                 TabPages.Clear()

@@ -66,6 +66,25 @@ Public Class LizenzTests
     End Sub
 
     <Fact>
+    Public Sub ManuelleAktivierungZeigtDieAktivierungMitBearbeitbarenFeldern()
+        Dim frm As New frmLizenzAssistent
+        frm.aktLizenzPur = New clsLizenzPur("", "", "", "", "")
+        Using dlg As New Dialoge
+            ' Without Activated (none under Xvfb) the button stays shown, as after a failed service call.
+            frm.Show()
+            frm.butTab1ManuelleAktivierung.Focus()
+            frm.butTab1ManuelleAktivierung.PerformClick()
+            Pumpen()
+            Assert.Equal("Aktivierung", frm.tabGesamt.SelectedTab.Key)
+            Assert.Single(frm.tabGesamt.TabPages)
+            Assert.False(frm.txtTab2Name.ReadOnly)
+            Assert.True(frm.butTab2AktivierungErstellen.Visible)
+            Assert.Empty(dlg.Meldungen)
+            frm.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProxyEinstellungenWerdenGespeichertUndGelesen()
         Dim strMeldung As String = ""
         RegDatenschreiben("Kunde", "Ort", "Key", "Reg", "Frei", strMeldung)
