@@ -335,16 +335,16 @@ Partial Public Class frmKnotenEingabe
                 ' The item text is the plain stream number produced by CStr(CLng(...)), for
                 ' example "7". It must match a Relation key exactly.
                 lstitmg.SubItems.Add(FindBezeichnung(lstitm.Text, dtBezeichnung))
-                lstitmg.SubItems.Add(lstitm.SubItems(2))
-                lstitmg.SubItems.Add(lstitm.SubItems(6))
+                lstitmg.SubItems.Add(lstitm.SubItems(2).Text)
+                lstitmg.SubItems.Add(lstitm.SubItems(6).Text)
                 ' Sub-items 2, 6, 9 (the waiting time W) and 10 are copied from the single-flow list
                 ' by position. When index 10 holds "-", "-" is written in place of index 9.
                 If lstitm.SubItems(10).Text <> "-" Then
-                    lstitmg.SubItems.Add(lstitm.SubItems(9))
+                    lstitmg.SubItems.Add(lstitm.SubItems(9).Text)
                 Else
                     lstitmg.SubItems.Add("-")
                 End If
-                lstitmg.SubItems.Add(lstitm.SubItems(10))
+                lstitmg.SubItems.Add(lstitm.SubItems(10).Text)
 
                 lstZusammenStroeme.Items.Add(lstitmg)
             End If
@@ -357,14 +357,14 @@ Partial Public Class frmKnotenEingabe
             'mischströme zusammenfassung rausgeben!
             lstitmg = New ListViewItem(lstitm.Text)
             lstitmg.SubItems.Add(FindBezeichnung(lstitm.Text, dtBezeichnung))
-            lstitmg.SubItems.Add(lstitm.SubItems(1))
-            lstitmg.SubItems.Add(lstitm.SubItems(3))
+            lstitmg.SubItems.Add(lstitm.SubItems(1).Text)
+            lstitmg.SubItems.Add(lstitm.SubItems(3).Text)
             If lstitm.SubItems(6).Text <> "-" Then
-                lstitmg.SubItems.Add(lstitm.SubItems(5))
+                lstitmg.SubItems.Add(lstitm.SubItems(5).Text)
             Else
                 lstitmg.SubItems.Add("-")
             End If
-            lstitmg.SubItems.Add(lstitm.SubItems(6))
+            lstitmg.SubItems.Add(lstitm.SubItems(6).Text)
 
             lstZusammenStroeme.Items.Add(lstitmg)
         Next

@@ -113,6 +113,11 @@ Public Class KreuzungTests
         Assert.Equal({"500", "1573", "3", "gut"}, {strMisch(1), strMisch(2), strMisch(5), strMisch(6)})
         Assert.Equal({"1+2+3", "4+5+6", "7+8+9", "10+11+12"}, frm.lstZusammenStroeme.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         Assert.Equal({"3", "gut"}, Zeile(frm.lstZusammenStroeme, "1+2+3").Skip(4))
+        ' The summary has subitems of its own: mono draws a shared subitem in the summary's columns in both lists.
+        Dim zusammen = frm.lstZusammenStroeme.Items.Cast(Of ListViewItem)().SelectMany(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)())
+        For Each lst As ListView In {frm.lstEinzelstroeme, frm.lstMischstroeme}
+            Assert.Empty(lst.Items.Cast(Of ListViewItem)().SelectMany(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)()).Intersect(zusammen))
+        Next
         Assert.Equal(2, frm.lstZusammenLinks.Items.Count)
         Assert.Equal("Ja", Zeile(frm.lstLinksabbiege, "1")(4))
         Assert.False(frm.butBerechnen.Enabled)
