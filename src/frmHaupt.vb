@@ -125,8 +125,8 @@ Public Class frmHaupt
                 strProgrammverzeichnis = System.IO.Path.GetDirectoryName(strProgrammverzeichnis)
                 ' The terms are read from AGB.pdf next to the executable. If the file is absent,
                 ' the click does nothing.
-                If System.IO.File.Exists(strProgrammverzeichnis & "\AGB.pdf") Then
-                    Call MakeFileOpen(strProgrammverzeichnis & "\AGB.pdf")
+                If System.IO.File.Exists(System.IO.Path.Combine(strProgrammverzeichnis, "AGB.pdf")) Then
+                    Call MakeFileOpen(System.IO.Path.Combine(strProgrammverzeichnis, "AGB.pdf"))
                 End If
             Case "mnuHilfeHilfe"
 

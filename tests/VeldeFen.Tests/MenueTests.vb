@@ -182,7 +182,7 @@ Public Class MenueTests
         Try
             Dim strAgb As String = Path.Combine(Path.GetDirectoryName(GetType(frmHaupt).Assembly.Location), "AGB.pdf")
             Assert.True(File.Exists(strAgb))
-            MakeFileOpen(strAgb)
+            Klicken("mnuHilfeAGB")
             Warten(Function() File.Exists(strOrdner & "/geoeffnet") AndAlso File.ReadAllText(strOrdner & "/geoeffnet") <> "")
             Assert.Equal(strAgb, File.ReadAllText(strOrdner & "/geoeffnet").Trim())
         Finally
