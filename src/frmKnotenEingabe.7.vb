@@ -30,12 +30,14 @@ Partial Public Class frmKnotenEingabe
         chkR9Aufweitung.Checked = False
 
         cmbR5Aufweitung.BeginUpdate()
+        cmbR5Aufweitung.Items.Clear()
         cmbR5Aufweitung.Items.Add("keine Aufweitung")
         cmbR5Aufweitung.Items.Add("Aufgeweitete Zufahrt")
         cmbR5Aufweitung.EndUpdate()
         cmbR5Aufweitung.SelectedIndex = 0
 
         cmbR11Aufweitung.BeginUpdate()
+        cmbR11Aufweitung.Items.Clear()
         cmbR11Aufweitung.Items.Add("keine Aufweitung")
         cmbR11Aufweitung.Items.Add("Aufgeweitete Zufahrt")
         cmbR11Aufweitung.EndUpdate()
