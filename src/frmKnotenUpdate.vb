@@ -67,6 +67,7 @@ Public Class frmKnotenUpdate
     Private Sub frmReaderUpdate_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If BackgroundWorker1.IsBusy = True Then
             BackgroundWorker1.CancelAsync()
+            If bolUpdateInProgess = True Then e.Cancel = True
         End If
     End Sub
 
@@ -390,18 +391,20 @@ endsub:
             FileWebResponse = FileWebRequest.GetResponse()
 
         Catch ex As Exception
-            lblNachrichten.Text = "Es ist ein Serverproblem aufgetreten!" & vbNewLine & vbNewLine & _
-                "Das Update kann nicht durchgeführt werden!"
-
-            bolUpdateAble = False
-            bolUpdateInProgess = False
-            butAbbruch.Visible = False
-            butWeiter.Visible = True
-            butProxy.Visible = False
-            pgbDetail.Visible = False
-
             'Invokes the delegate safely
             Me.Invoke(New frmKnotenUpdate.DownloadCompleteSafe(AddressOf DownloadComplete), True)
+            Me.Invoke(New MethodInvoker(Sub()
+                lblNachrichten.Text = "Es ist ein Serverproblem aufgetreten!" & vbNewLine & vbNewLine & _
+                    "Das Update kann nicht durchgeführt werden!"
+
+                bolUpdateAble = False
+                bolUpdateInProgess = False
+                butAbbruch.Visible = False
+                butWeiter.Visible = True
+                butProxy.Visible = False
+                pgbDetail.Visible = False
+            End Sub))
+
             Exit Sub
         End Try
 
@@ -417,54 +420,61 @@ endsub:
         Me.Invoke(New frmKnotenUpdate.ChangeTextsSafe(AddressOf ChangeTexts), _
         fileSize, 0, 0, 0)
 
-        targetStream = New System.IO.FileStream(System.IO.Path.Combine(strTempPath, strSYSUpdateDatei), System.IO.FileMode.Create)
+        Try
+            targetStream = New System.IO.FileStream(System.IO.Path.Combine(strTempPath, strSYSUpdateDatei), System.IO.FileMode.Create)
 
-        Dim read As Integer
-        Dim totalDownloadedByte As Integer = 0
+            Dim read As Integer
+            Dim totalDownloadedByte As Integer = 0
 
-        'to calculate the size&c.
+            'to calculate the size&c.
 
-        Dim sw As New Stopwatch
-        Dim speed As Double = -1
-        Dim loops As Integer = 0
+            Dim sw As New Stopwatch
+            Dim speed As Double = -1
+            Dim loops As Integer = 0
+            Dim lngLoopBytes As Long = 0
 
-        Do
-            'If the file is cancelled for download
-            If BackgroundWorker1.CancellationPending Then Exit Do
+            Do
+                'If the file is cancelled for download
+                If BackgroundWorker1.CancellationPending Then Exit Do
 
-            sw.Start()
+                sw.Start()
 
-            Dim arrBytes(4095) As Byte
+                Dim arrBytes(4095) As Byte
 
-            read = FileWebResponse.GetResponseStream().Read(arrBytes, 0, 4096)
+                read = FileWebResponse.GetResponseStream().Read(arrBytes, 0, 4096)
 
-            totalDownloadedByte = totalDownloadedByte + read
+                totalDownloadedByte = totalDownloadedByte + read
 
-            percent = CShort(CLng(totalDownloadedByte) * 100 / fileSize)
+                If fileSize > 0 Then percent = CShort(CLng(totalDownloadedByte) * 100 / fileSize)
 
-            Me.Invoke(New frmKnotenUpdate.ChangeTextsSafe(AddressOf ChangeTexts), _
-                fileSize, totalDownloadedByte, percent, speed)
+                Me.Invoke(New frmKnotenUpdate.ChangeTextsSafe(AddressOf ChangeTexts), _
+                    fileSize, totalDownloadedByte, percent, speed)
 
-            If read = 0 Then Exit Do
-
-
-            targetStream.Write(arrBytes, 0, read)
-
-            sw.Stop()
-
-            loops = loops + 1
-            If loops >= 5 Then
-                speed = 4096 * 5 / (sw.ElapsedMilliseconds / 1000)
-                sw.Reset()
-                loops = 0
-            End If
+                If read = 0 Then Exit Do
 
 
-        Loop
+                targetStream.Write(arrBytes, 0, read)
+                lngLoopBytes = lngLoopBytes + read
 
-        'Close streams
-        FileWebResponse.GetResponseStream().Close()
-        targetStream.Close()
+                sw.Stop()
+
+                loops = loops + 1
+                If loops >= 5 Then
+                    speed = lngLoopBytes / (sw.ElapsedMilliseconds / 1000)
+                    sw.Reset()
+                    lngLoopBytes = 0
+                    loops = 0
+                End If
+
+
+            Loop
+
+        Finally
+            'Close streams
+            If targetStream IsNot Nothing Then targetStream.Close()
+            FileWebResponse.GetResponseStream().Close()
+            FileWebResponse.Close()
+        End Try
 
         'if cancelled, the file is deleted
         If BackgroundWorker1.CancellationPending Then
@@ -472,7 +482,7 @@ endsub:
             'Invokes the delegate safely
             Me.Invoke(New frmKnotenUpdate.DownloadCompleteSafe(AddressOf DownloadComplete), True)
             aktLizenzPur.Status = "Close"
-            Me.Close()
+            Me.Invoke(New MethodInvoker(AddressOf Me.Close))
             Exit Sub
         End If
 
