@@ -214,7 +214,7 @@ Partial Public Class frmKreisEingabe
                 End If
 
                 ' For example, a circulating flow of 500 with factor 1 gives 1141 - 289 = 852.
-                drErgebnis("LFLE") = Math.Round(((1141 - (0.578 * intSumme_QK)) * dbRad), 0)
+                drErgebnis("LFLE") = Math.Round(((1141 - (0.578 * drErgebnis("LFQK"))) * dbRad), 0)
 
                 drErgebnis("LFR") = drErgebnis("LFLE") - drErgebnis("LFQE")
 
@@ -454,6 +454,7 @@ Partial Public Class frmKreisEingabe
             Return sigma_1 + k + (1 / mmy)
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Function
