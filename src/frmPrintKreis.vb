@@ -33,10 +33,19 @@ Public Class frmPrintKreis
 
     Public c1r As C1.C1Report.C1Report
 
+    Private subBemessung As C1.C1Report.C1Report
+
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         c1r = New C1.C1Report.C1Report
 
         StartBerechnung()
+    End Sub
+
+    Private Sub Form_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If subBemessung IsNot Nothing Then
+            subBemessung.Dispose()
+            subBemessung = Nothing
+        End If
     End Sub
 
     Public Sub StartBerechnung()
@@ -141,10 +150,12 @@ Public Class frmPrintKreis
 
         End If
 
-        ' The subreport is disposed only after c1r's document has been taken for the preview.
+        ' The subreport is kept until the next rebuild or until the form closes, because the
+        ' preview renders and prints c1r's document later.
         C1PrintPreview1.Document = c1r.Document
 
-        c1rTemp.Dispose()
+        If subBemessung IsNot Nothing Then subBemessung.Dispose()
+        subBemessung = c1rTemp
 
     End Sub
 
