@@ -704,6 +704,7 @@ Module modBerechnung
 		Dim dblPHIb1 As Double
 		Dim dblPHIb7 As Double
 		Dim dblTg As Double
+		Dim dblTg1 As Double
 		Dim dblPfrei1 As Double
 		Dim dblPfrei7 As Double
 		Dim dblA1 As Double
@@ -736,6 +737,7 @@ Module modBerechnung
 		
 		If aktFRM.optInnerorts1.Checked Then
 			dblTg = CDbl(aktFRM.txZGZLAI.Text)
+			dblTg1 = dblTg
 		Else
 			If aktFRM.optBallungsraum1.Checked Then
 				If aktFRM.chkR3Aufweitung.Checked Or aktFRM.chkR3Insel.Checked Then
@@ -743,11 +745,21 @@ Module modBerechnung
 				Else
 					dblTg = CDbl(aktFRM.txZGZLAiBoR.Text)
 				End If
+				If aktFRM.chkR9Aufweitung.Checked Or aktFRM.chkR9Insel.Checked Then
+					dblTg1 = CDbl(aktFRM.txZGZLAiBmR.Text)
+				Else
+					dblTg1 = CDbl(aktFRM.txZGZLAiBoR.Text)
+				End If
 			Else
 				If aktFRM.chkR3Aufweitung.Checked Or aktFRM.chkR3Insel.Checked Then
 					dblTg = CDbl(aktFRM.txZGZLAaBmR.Text)
 				Else
 					dblTg = CDbl(aktFRM.txZGZLAaBoR.Text)
+				End If
+				If aktFRM.chkR9Aufweitung.Checked Or aktFRM.chkR9Insel.Checked Then
+					dblTg1 = CDbl(aktFRM.txZGZLAaBmR.Text)
+				Else
+					dblTg1 = CDbl(aktFRM.txZGZLAaBoR.Text)
 				End If
 			End If
 		End If
@@ -768,7 +780,7 @@ Module modBerechnung
 			
 			' exp(-(q8+q9) * tg / 3600) times p0(1), which CalcKreuzungL has already set. Example:
 			' q8+q9 = 600 and tg = 6 give e^-1 = 0.368 before the p0 factor.
-			dblPfrei1 = System.Math.Exp((intEq(8) + intEq(9)) * dblTg / 3600 * (-1)) * intEp0(1)
+			dblPfrei1 = System.Math.Exp((intEq(8) + intEq(9)) * dblTg1 / 3600 * (-1)) * intEp0(1)
 			dblTV1 = dblPfrei1 * ((intVP - intVA) / 6.48 - (intVP * intVP - intVA * intVA) / (intVP * 12.96)) + (1 - dblPfrei1) * (intVP / 12.96)
 			
 			If intEq(1) + intEq(2) = 0 Then
@@ -1283,7 +1295,7 @@ Module modBerechnung
 		Try
 			' Zero capacity with positive demand returns -1, and CalcWartezeit rates that
 			' "ungünstig" because it is below 0. If anything inside the Try throws, the function
-			' keeps its default of 0, which CalcWartezeit rates "gut".
+			' also returns -1 when there is demand; with none (the formula gives NaN) it returns 0.
 			If (mmy = 0 And q > 0) Then
 				FormelWartezeit = -1
 				Exit Function
@@ -1306,6 +1318,7 @@ Module modBerechnung
 			
 			FormelWartezeit = mey + pp + (1 / mmy)
 		Catch ex As Exception
+			If q > 0 Then FormelWartezeit = -1
 		End Try
 	End Function
 	
