@@ -6,7 +6,8 @@ Module modForm
     Public Sub OpenForm(ByVal strFormName As String, ByVal frmAktuell As Form)
 
         If Not (FormIsLoaded(strFormName, frmAktuell)) Then
-            Dim frmNeu As New Form
+            Dim frmNeu As Form = DirectCast(Activator.CreateInstance(Array.Find(System.Reflection.Assembly.GetExecutingAssembly().GetTypes(), Function(t) t.Name = strFormName)), Form)
+            frmNeu.Name = strFormName
             frmNeu.MdiParent = frmAktuell
             frmNeu.ControlBox = False
             frmNeu.StartPosition = FormStartPosition.CenterParent
