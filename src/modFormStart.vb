@@ -109,6 +109,12 @@ Module modFormStart
     sngLeft = modGlobals.aktfrmHaupt.Left
     sngWidth = modGlobals.aktfrmHaupt.Width
     sngHeight = modGlobals.aktfrmHaupt.Height
+    If modGlobals.aktfrmHaupt.WindowState = FormWindowState.Minimized Then
+      sngTop = modGlobals.aktfrmHaupt.RestoreBounds.Top
+      sngLeft = modGlobals.aktfrmHaupt.RestoreBounds.Left
+      sngWidth = modGlobals.aktfrmHaupt.RestoreBounds.Width
+      sngHeight = modGlobals.aktfrmHaupt.RestoreBounds.Height
+    End If
 
     Dim strNewStart As String
     Dim intStartPosition As Short = CShort(modGlobals.aktfrmHaupt.StartPosition.GetHashCode())
