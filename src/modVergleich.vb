@@ -18,8 +18,8 @@ Module modVergleich
 
 
         ' A missing table, an empty table (Rows(0)), a missing column or a DBNull value that CSng
-        ' cannot convert all throw. Each shows the message and returns bolCheckParameterOK as it
-        ' stands at that point.
+        ' cannot convert all throw. Each shows the message and returns False, as the
+        ' parameters were not fully checked.
         Try
 
             ' The reference tables use the same table and column names as dsKnoten. Values are
@@ -254,7 +254,7 @@ Module modVergleich
 
         Catch exp As Exception
             MessageBox.Show(exp.Message)
-            Return bolCheckParameterOK
+            Return False
         End Try
 
         ' Runs only after a full match or a mismatch. The Catch returns before reaching this line.
