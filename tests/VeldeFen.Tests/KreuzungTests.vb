@@ -172,6 +172,26 @@ Public Class KreuzungTests
     End Sub
 
     <Fact>
+    Public Sub Strom1RechnetMitDerZeitlueckeSeinerZufahrt()
+        ' Outside built-up areas, with a speed VA that lets the gap time count, a widened approach 9
+        ' gives stream 1 what a widened approach 3 gives stream 7 in the mirrored crossing.
+        Dim frm As frmKnotenEingabe = Neu()
+        frm.optInnerorts2.Checked = True
+        frm.txtVA.Text = "30"
+        Eingeben(frm, "PKW", intPKW)
+        frm.chkR9Aufweitung.Checked = True
+        frm.butBerechnen.PerformClick()
+        Dim strStrom1() As String = Zeile(frm.lstLinksabbiege, "1")
+
+        Eingeben(frm, "PKW", intPKW.Skip(6).Concat(intPKW.Take(6)).ToArray())
+        frm.chkR9Aufweitung.Checked = False
+        frm.chkR3Aufweitung.Checked = True
+        frm.butBerechnen.PerformClick()
+        Assert.Equal(Zeile(frm.lstLinksabbiege, "7").Skip(1).Take(4), strStrom1.Skip(1).Take(4))
+        Schliessen(frm)
+    End Sub
+
+    <Fact>
     Public Sub GespeicherteKreuzungOeffnetMitGleichenEingabenUndErgebnissen()
         Dim strDatei As String = Path.Combine(strOrdner, "Test.kno")
         Dim frm As frmKnotenEingabe = Neu()
