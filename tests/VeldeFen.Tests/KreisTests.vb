@@ -127,6 +127,18 @@ Public Class KreisTests
     End Sub
 
     <Fact>
+    Public Sub KreisfahrbahnUeber1400RechnetMit1400()
+        Dim frm As frmKreisEingabe = Neu()
+        ' 2000 PKW pass arm 1 (3→2, 4→2); its 400 PKW entering exceed the capacity left.
+        VolumenEingeben(frm, {{1, 2, 400}, {3, 2, 1000}, {4, 2, 1000}}, "RXPKW")
+
+        Assert.Equal({"1400", "332", "ÜBERLASTET"}, {"LFQK", "LFLE", "LFQUAL"}.Select(Function(s) Texte(frm, "dgErgebnis", s)(0)))
+
+        dlg.MeldungAntwort = DialogResult.Yes
+        Schliessen(frm)
+    End Sub
+
+    <Fact>
     Public Sub DruckvorschauZeigtArmergebnisseUndRelationen()
         Dim frm As frmKreisEingabe = Neu()
         VolumenEingeben(frm, intVolumen, "RXPKW")
