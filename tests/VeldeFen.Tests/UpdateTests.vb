@@ -40,6 +40,24 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub FehlendeUpdateDateiMeldetEinServerproblem()
+        Dim strText As String = ""
+        Using standIn As New Dienst("3.2.00", New Byte() {1, 2, 3})
+            Dim aktLizenzPur As clsLizenzPur = UpdateSuchen(
+                Sub(f)
+                    Warten(Function() f.butWeiter.Visible)
+                    File.Delete(Path.Combine(standIn.strOrdner, "VeldeFenUpdate.exe"))
+                    f.butWeiter.PerformClick()
+                    Warten(Function() f.butWeiter.Visible)
+                    strText = f.lblNachrichten.Text
+                    f.butWeiter.PerformClick()
+                End Sub)
+            Assert.Equal("Close", aktLizenzPur.Status)
+        End Using
+        Assert.StartsWith("Es ist ein Serverproblem aufgetreten!", strText)
+    End Sub
+
+    <Fact>
     Public Sub GleicheVersionIstAktuell()
         Dim strText As String = ""
         Using New Dienst("3.1.00", New Byte() {1, 2, 3})
