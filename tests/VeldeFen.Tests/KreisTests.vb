@@ -7,7 +7,7 @@ Imports System.IO
 Public Class KreisTests
     Inherits MitHauptfenster
 
-    ' The example of the issue: PKW/h per relation (from, to, PKW); 20 LKW more on 1→3, 200 pedestrians on arm 2.
+    ' A worked example: PKW/h per relation (from, to, PKW); 20 LKW more on 1→3, 200 pedestrians on arm 2.
     Private Shared ReadOnly intVolumen(,) As Integer = {{1, 2, 100}, {1, 3, 200}, {1, 4, 50}, {2, 3, 80}, {2, 4, 150}, {2, 1, 60},
                                                          {3, 4, 120}, {3, 1, 250}, {3, 2, 40}, {4, 1, 90}, {4, 2, 70}, {4, 3, 30}}
 

@@ -7,7 +7,7 @@ Imports System.IO
 Public Class KreuzungTests
     Inherits MitHauptfenster
 
-    ' The example of the issue: cars only, streams 1 to 12.
+    ' A worked example: cars only, streams 1 to 12.
     Private Shared ReadOnly intPKW() As Integer = {50, 400, 50, 20, 30, 40, 60, 500, 40, 20, 30, 40}
 
     ''' <summary>New crossing: frmHaupt's menu opens frmNeuAuswahl, whose button opens the form.</summary>
