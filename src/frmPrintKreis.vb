@@ -150,8 +150,8 @@ Public Class frmPrintKreis
 
         End If
 
-        ' The subreport is kept until the next rebuild or until the form closes, because the
-        ' preview renders and prints c1r's document later.
+        ' The subreport is kept until the next rebuild or until the form closes, because c1r's
+        ' field subLageUndGeo still refers to it.
         C1PrintPreview1.Document = c1r.Document
 
         If subBemessung IsNot Nothing Then subBemessung.Dispose()
