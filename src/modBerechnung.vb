@@ -1323,8 +1323,7 @@ Module modBerechnung
 	End Function
 	
 	''' <summary>
-	''' Same computation as FormelWartezeit, but the result is a Double and a demand of zero also
-	''' returns -1.
+	''' Same computation as FormelWartezeit, but the result is a Double.
 	''' </summary>
 	Public Function FormelWartezeit2(ByVal mmy As Single, ByVal q As Single, Optional ByVal intArt As Short = 0) As Double
 		
@@ -1340,11 +1339,10 @@ Module modBerechnung
 		
 		dblFahrzeug = CDbl(aktFRM.txtFahrzeug.Text)
 		Try
-			' Unlike FormelWartezeit, a demand of zero also returns -1 here. CalcKreuzungLinks
-			' then gets -1 as the waiting time for a left-turn stream that has no load or no
-			' capacity, and that -1 goes into the divisor TW + TV of qgmax.
+			' As in FormelWartezeit, zero capacity with demand returns -1 and a demand of zero
+			' returns 0, so a left-turn stream without load adds no waiting time to TW + TV of qgmax.
 			If (mmy = 0 And q > 0) Or (mmy > 0 And q = 0) Or (mmy = 0 And q = 0) Then
-				FormelWartezeit2 = -1
+				If q > 0 Then FormelWartezeit2 = -1
 				Exit Function
 			End If
 			mmy = mmy / 3600
