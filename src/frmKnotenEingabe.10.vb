@@ -30,10 +30,8 @@ Partial Public Class frmKnotenEingabe
             Select Case CLng(drMischströme("Strom"))
                 Case 1
                     If optKreuzung1.Checked Then
-                        ' And does not short-circuit, so both CLng calls run even when the box is
-                        ' unchecked. Both text boxes must hold whole numbers, or the conversion
-                        ' throws.
-                        If chkR1Aufweitung.Checked And CLng(txi01Streifen.Text) < CLng(txtR1Plaetze.Text) Then
+                        ' The text boxes are only read when the box is checked, as in the calculation.
+                        If chkR1Aufweitung.Checked AndAlso CLng(txi01Streifen.Text) < CLng(txtR1Plaetze.Text) Then
                             blnMobilitätsgarantie = True
                         Else
                             blnMobilitätsgarantie = False
@@ -44,7 +42,7 @@ Partial Public Class frmKnotenEingabe
                 Case 3
                     ' Same rule as stream 1, but with the R7 controls. Unlike stream 1, this does
                     ' not depend on optKreuzung1.
-                    If chkR7Aufweitung.Checked And CLng(txi07Streifen.Text) < CLng(txtR7Plaetze.Text) Then
+                    If chkR7Aufweitung.Checked AndAlso CLng(txi07Streifen.Text) < CLng(txtR7Plaetze.Text) Then
                         blnMobilitätsgarantie = True
                     Else
                         blnMobilitätsgarantie = False
