@@ -192,6 +192,33 @@ Public Class KreuzungTests
     End Sub
 
     <Fact>
+    Public Sub LinksabbiegerOhneVerkehrErfordernKeinenStreifen()
+        ' Stream 7 carries no left-turners, the oncoming streams 2 and 3 are light and VP is 30.
+        Dim frm As frmKnotenEingabe = Neu()
+        frm.cmbVP.SelectedValue = 30
+        Eingeben(frm, "PKW", {50, 10, 10, 20, 30, 40, 0, 500, 40, 20, 30, 40})
+        frm.butBerechnen.PerformClick()
+
+        Dim strStrom7() As String = Zeile(frm.lstLinksabbiege, "7")
+        Assert.True(CLng(strStrom7(2)) > 0)
+        Assert.Equal("Nein", strStrom7(4))
+        Schliessen(frm)
+    End Sub
+
+    <Fact>
+    Public Sub LeerePlaetzeOhneAufweitungStoerenDieBerechnungNicht()
+        Dim frm As frmKnotenEingabe = Neu()
+        Eingeben(frm, "PKW", intPKW)
+        frm.txtR1Plaetze.Text = ""
+        frm.txtR7Plaetze.Text = ""
+        frm.butBerechnen.PerformClick()
+
+        Assert.Equal({"1573", "3"}, {Zeile(frm.lstMischstroeme, "1+2+3")(2), Zeile(frm.lstMischstroeme, "1+2+3")(5)})
+        Assert.Equal(2, frm.lstLinksabbiege.Items.Count)
+        Schliessen(frm)
+    End Sub
+
+    <Fact>
     Public Sub GespeicherteKreuzungOeffnetMitGleichenEingabenUndErgebnissen()
         Dim strDatei As String = Path.Combine(strOrdner, "Test.kno")
         Dim frm As frmKnotenEingabe = Neu()
